@@ -729,6 +729,7 @@ Partial Class Form1
         Me.VRibbonHorizontalLayoutPanel3.BackColor = System.Drawing.Color.Transparent
         Me.VRibbonHorizontalLayoutPanel3.CanAmiate = False
         Me.VRibbonHorizontalLayoutPanel3.Controls.Add(Me.VRibbonGroup8)
+        Me.VRibbonHorizontalLayoutPanel3.Controls.Add(Me.VRibbonGroup9)
         Me.VRibbonHorizontalLayoutPanel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.VRibbonHorizontalLayoutPanel3.Location = New System.Drawing.Point(4, 4)
         Me.VRibbonHorizontalLayoutPanel3.Name = "VRibbonHorizontalLayoutPanel3"
