@@ -173,6 +173,8 @@ Public Class Form1
         ListBox1.Items.Clear()
         ' An empty location clears the preview along with the list.
         PictureBox1.ImageLocation = ""
+        ' Mono's PictureBox keeps an image that finished loading when the location is emptied.
+        PictureBox1.Image = Nothing
     End Sub
     
     ''' <summary>

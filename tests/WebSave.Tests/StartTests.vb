@@ -16,7 +16,7 @@ Public Class StartTests
     Public Sub ProgramOpensTheMainWindowAfterTheCopyrightNotice()
         Ui.Run(Sub()
                    Ui.Forms.Form1 = Nothing
-                   Dim window = New Starter().CreateMainForm()
+                   Dim window = CType(New Starter().CreateMainForm(), Global.WebSave.Form1)
                    Assert.Same(Ui.Forms.Form1, window)
                    Dim notice As String = Nothing
                    Dim box = Ui.Answer(AddressOf window.Show, Sub(shown)
@@ -28,6 +28,9 @@ Public Class StartTests
                    Assert.True(window.Visible)
                    Assert.Equal("Galdevan Catcher", window.Text)
                    Assert.True(Ui.Forms.Form1.Timer1.Enabled)
+                   ' The start page can't be reached here: it shows as an error page under its address.
+                   Assert.Equal("http://www.google.co.uk/", window.TextBox1.Text)
+                   Assert.Contains("This page can't be displayed", window.WebBrowser.Document.Body.InnerHtml)
                End Sub)
     End Sub
 

@@ -1,0 +1,136 @@
+Imports System.Drawing.Imaging
+
+''' <summary>The preview, the element list's tools and the Save window, on the images of a page
+''' listed by Get Elements: a.png, pics/b.gif and c.jpg.</summary>
+Public Class ImageTests
+    ''' <summary>The main window with the page's images listed and the first one previewed.</summary>
+    Private Shared Function Listed() As Global.WebSave.Form1
+        Dim window = Ui.MainWindow()
+        Ui.Go(window, Path.Combine(Ui.NewSite(), "pictures.html"))
+        Ui.Click(window.VButton1)
+        window.ListBox1.SelectedIndex = 0
+        Assert.True(Ui.WaitFor(Function() window.PictureBox1.Image IsNot Nothing AndAlso window.PictureBox1.Image.Size = New Size(30, 20)))
+        Return window
+    End Function
+
+    <Fact>
+    Public Sub ChoosingAnAddressPreviewsIt()
+        Ui.Run(Sub()
+                   Dim window = Listed()
+                   Assert.Equal(window.ListBox1.Items(0), window.PictureBox1.ImageLocation)
+                   window.PictureBox1.ImageLocation = Nothing
+                   Ui.Raise(window.ListBox1, "OnDoubleClick", EventArgs.Empty)
+                   Assert.Equal(window.ListBox1.Items(0), window.PictureBox1.ImageLocation)
+                   window.ListBox1.SelectedIndex = 1
+                   Assert.True(Ui.WaitFor(Function() window.PictureBox1.Image IsNot Nothing AndAlso window.PictureBox1.Image.Size = New Size(40, 25)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheListAndThePreviewAndSaveImageFollowsTheList()
+        Ui.Run(Sub()
+                   Dim window = Listed()
+                   Assert.True(Ui.WaitFor(Function() window.VButton7.Enabled))
+                   Ui.Click(window.VButton8)
+                   Assert.Empty(window.ListBox1.Items)
+                   Assert.Null(window.PictureBox1.Image)
+                   Assert.True(Ui.WaitFor(Function() Not window.VButton7.Enabled))
+                   Ui.Click(window.VButton1)
+                   Assert.True(Ui.WaitFor(Function() window.VButton7.Enabled))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PreviewMenuCopiesTheImageAndItsAddressAndOpensSave()
+        Ui.Run(Sub()
+                   Dim window = Listed()
+                   Assert.Same(window.ContextMenuStrip1, window.PictureBox1.ContextMenuStrip)
+                   Clipboard.Clear()
+                   window.CopyImageToolStripMenuItem.PerformClick()
+                   Assert.True(Clipboard.ContainsImage())
+                   window.CopyImageLocationToolStripMenuItem.PerformClick()
+                   Assert.Equal(window.ListBox1.Items(0), Clipboard.GetText())
+                   window.SaveImagToolStripMenuItem.PerformClick()
+                   Dim save = Ui.Forms.Save
+                   Try
+                       Assert.True(save.Visible)
+                   Finally
+                       save.Close()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWindowFollowsThePreview()
+        Ui.Run(Sub()
+                   Dim window = Listed()
+                   Ui.Click(window.VButton7)
+                   Dim save = Ui.Forms.Save
+                   Try
+                       Assert.True(Ui.WaitFor(Function() save.PictureBox1.Image Is window.PictureBox1.Image AndAlso save.IMGlocation.Text <> ""))
+                       Assert.Equal("30", save.IMG_WIdth.Text)
+                       Assert.Equal("20", save.IMAGE_HEIGHT.Text)
+                       Assert.Equal(CStr(CInt(window.PictureBox1.Image.PixelFormat)), save.IMGBounds.Text)
+                       Assert.Equal(window.ListBox1.Items(0), save.IMGlocation.Text)
+                       window.ListBox1.SelectedIndex = 2
+                       Assert.True(Ui.WaitFor(Function() save.IMG_WIdth.Text = "50" AndAlso save.IMGlocation.Text = window.ListBox1.Items(2)))
+                       Assert.Equal("35", save.IMAGE_HEIGHT.Text)
+                       Ui.Raise(save.IMGlocation, "OnClick", EventArgs.Empty)
+                       Assert.Equal(save.IMGlocation.Text, save.IMGlocation.SelectedText)
+                   Finally
+                       save.Close()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EachSaveButtonWritesTheImageInItsOwnFormatUnderItsExtension()
+        Ui.Run(Sub()
+                   Dim window = Listed()
+                   window.ListBox1.SelectedIndex = 1
+                   Assert.True(Ui.WaitFor(Function() window.PictureBox1.Image IsNot Nothing AndAlso window.PictureBox1.Image.Size = New Size(40, 25)))
+                   Ui.Click(window.VButton7)
+                   Dim save = Ui.Forms.Save
+                   Dim folder = Ui.NewSite()
+                   Try
+                       Assert.True(Ui.WaitFor(Function() save.PictureBox1.Image Is window.PictureBox1.Image))
+                       Dim buttons = {save.VButton1, save.VButton2, save.VButton4, save.VButton3, save.PCXBTN, save.VButton5, save.VButton8}
+                       Dim dialogs = {save.JPEG, save.PNG, save.GIF, save.TIFF, save.PCX, save.TGA, save.RAW}
+                       Dim extensions = {".jpg", ".png", ".gif", ".tiff", ".pcx", ".tga", ".raw"}
+                       For i = 0 To buttons.Length - 1
+                           Dim name = Path.Combine(folder, "saved" & i)
+                           Ui.Answer(Sub() Ui.Click(buttons(i)), Sub(shown) Ui.ChooseFile(shown, name))
+                           Dim written = dialogs(i).FileName & extensions(i)
+                           Assert.StartsWith(name, written)
+                           Using copy = Image.FromFile(written)
+                               Assert.Equal(ImageFormat.Gif, copy.RawFormat)
+                               Assert.Equal(New Size(40, 25), copy.Size)
+                           End Using
+                       Next
+                   Finally
+                       save.Close()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWindowCopiesTheImageFromItsButtonAndItsPictureMenu()
+        Ui.Run(Sub()
+                   Dim window = Listed()
+                   Ui.Click(window.VButton7)
+                   Dim save = Ui.Forms.Save
+                   Try
+                       Assert.True(Ui.WaitFor(Function() save.PictureBox1.Image Is window.PictureBox1.Image))
+                       Clipboard.Clear()
+                       Ui.Click(save.VButton6)
+                       Assert.True(Clipboard.ContainsImage())
+                       Clipboard.Clear()
+                       Assert.Same(save.ContextMenuStrip1, save.PictureBox1.ContextMenuStrip)
+                       save.CopyImageToolStripMenuItem.PerformClick()
+                       Assert.True(Clipboard.ContainsImage())
+                   Finally
+                       save.Close()
+                   End Try
+               End Sub)
+    End Sub
+End Class
