@@ -13,6 +13,19 @@ Public Class ImageTests
         Return window
     End Function
 
+    ''' <summary>Opens the Save window with Save Image, waits until it shows the preview, runs check on
+    ''' it and closes it.</summary>
+    Private Shared Sub InSaveWindow(window As Global.WebSave.Form1, check As Action(Of Global.WebSave.Save))
+        Ui.Click(window.VButton7)
+        Dim save = Ui.Forms.Save
+        Try
+            Assert.True(Ui.WaitFor(Function() save.PictureBox1.Image Is window.PictureBox1.Image AndAlso save.IMGlocation.Text <> ""))
+            check(save)
+        Finally
+            save.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ChoosingAnAddressPreviewsIt()
         Ui.Run(Sub()
@@ -64,10 +77,7 @@ Public Class ImageTests
     Public Sub SaveWindowFollowsThePreview()
         Ui.Run(Sub()
                    Dim window = Listed()
-                   Ui.Click(window.VButton7)
-                   Dim save = Ui.Forms.Save
-                   Try
-                       Assert.True(Ui.WaitFor(Function() save.PictureBox1.Image Is window.PictureBox1.Image AndAlso save.IMGlocation.Text <> ""))
+                   InSaveWindow(window, Sub(save)
                        Assert.Equal("30", save.IMG_WIdth.Text)
                        Assert.Equal("20", save.IMAGE_HEIGHT.Text)
                        Assert.Equal(CStr(CInt(window.PictureBox1.Image.PixelFormat)), save.IMGBounds.Text)
@@ -77,9 +87,7 @@ Public Class ImageTests
                        Assert.Equal("35", save.IMAGE_HEIGHT.Text)
                        Ui.Raise(save.IMGlocation, "OnClick", EventArgs.Empty)
                        Assert.Equal(save.IMGlocation.Text, save.IMGlocation.SelectedText)
-                   Finally
-                       save.Close()
-                   End Try
+                   End Sub)
                End Sub)
     End Sub
 
@@ -89,17 +97,14 @@ Public Class ImageTests
                    Dim window = Listed()
                    window.ListBox1.SelectedIndex = 1
                    Assert.True(Ui.WaitFor(Function() window.PictureBox1.Image IsNot Nothing AndAlso window.PictureBox1.Image.Size = New Size(40, 25)))
-                   Ui.Click(window.VButton7)
-                   Dim save = Ui.Forms.Save
                    Dim folder = Ui.NewSite()
-                   Try
-                       Assert.True(Ui.WaitFor(Function() save.PictureBox1.Image Is window.PictureBox1.Image))
+                   InSaveWindow(window, Sub(save)
                        Dim buttons = {save.VButton1, save.VButton2, save.VButton4, save.VButton3, save.PCXBTN, save.VButton5, save.VButton8}
                        Dim dialogs = {save.JPEG, save.PNG, save.GIF, save.TIFF, save.PCX, save.TGA, save.RAW}
                        Dim extensions = {".jpg", ".png", ".gif", ".tiff", ".pcx", ".tga", ".raw"}
                        For i = 0 To buttons.Length - 1
-                           Dim name = Path.Combine(folder, "saved" & i)
-                           Ui.Answer(Sub() Ui.Click(buttons(i)), Sub(shown) Ui.ChooseFile(shown, name))
+                           Dim name = Path.Combine(folder, "saved" & i), button = buttons(i)
+                           Ui.Answer(Sub() Ui.Click(button), Sub(shown) Ui.ChooseFile(shown, name))
                            Dim written = dialogs(i).FileName & extensions(i)
                            Assert.StartsWith(name, written)
                            Using copy = Image.FromFile(written)
@@ -107,20 +112,14 @@ Public Class ImageTests
                                Assert.Equal(New Size(40, 25), copy.Size)
                            End Using
                        Next
-                   Finally
-                       save.Close()
-                   End Try
+                   End Sub)
                End Sub)
     End Sub
 
     <Fact>
     Public Sub SaveWindowCopiesTheImageFromItsButtonAndItsPictureMenu()
         Ui.Run(Sub()
-                   Dim window = Listed()
-                   Ui.Click(window.VButton7)
-                   Dim save = Ui.Forms.Save
-                   Try
-                       Assert.True(Ui.WaitFor(Function() save.PictureBox1.Image Is window.PictureBox1.Image))
+                   InSaveWindow(Listed(), Sub(save)
                        Clipboard.Clear()
                        Ui.Click(save.VButton6)
                        Assert.True(Clipboard.ContainsImage())
@@ -128,9 +127,7 @@ Public Class ImageTests
                        Assert.Same(save.ContextMenuStrip1, save.PictureBox1.ContextMenuStrip)
                        save.CopyImageToolStripMenuItem.PerformClick()
                        Assert.True(Clipboard.ContainsImage())
-                   Finally
-                       save.Close()
-                   End Try
+                   End Sub)
                End Sub)
     End Sub
 End Class
