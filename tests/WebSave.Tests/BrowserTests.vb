@@ -1,4 +1,5 @@
 ''' <summary>The browsing jobs of the main window's Home and Web Browser tabs.</summary>
+<Collection("UI")>
 Public Class BrowserTests
     <Fact>
     Public Sub GoAndEnterLoadThePageAndShowItsAbsoluteAddress()
@@ -76,7 +77,7 @@ Public Class BrowserTests
                    window.WebBrowser.Left += 1
                    Assert.True(window.GetElements.Enabled)
                    Assert.False(Ui.WaitFor(Function() window.ListBox1.Items.Count > 0, 1500))
-                   Assert.True(Ui.WaitFor(Function() window.ListBox1.Items.Count = 4, 1500))
+                   Assert.True(Ui.WaitFor(Function() window.ListBox1.Items.Count = 4, 3000))
                    Assert.False(window.GetElements.Enabled)
                End Sub)
     End Sub

@@ -2,6 +2,7 @@ Imports System.Drawing.Imaging
 
 ''' <summary>The preview, the element list's tools and the Save window, on the images of a page
 ''' listed by Get Elements: a.png, pics/b.gif and c.jpg.</summary>
+<Collection("UI")>
 Public Class ImageTests
     ''' <summary>The main window with the page's images listed and the first one previewed.</summary>
     Private Shared Function Listed() As Global.WebSave.Form1
@@ -16,6 +17,7 @@ Public Class ImageTests
     ''' <summary>Opens the Save window with Save Image, waits until it shows the preview, runs check on
     ''' it and closes it.</summary>
     Private Shared Sub InSaveWindow(window As Global.WebSave.Form1, check As Action(Of Global.WebSave.Save))
+        Assert.True(Ui.WaitFor(Function() window.VButton7.Enabled))
         Ui.Click(window.VButton7)
         Dim save = Ui.Forms.Save
         Try

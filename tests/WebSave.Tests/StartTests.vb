@@ -2,6 +2,7 @@ Imports System.ComponentModel
 Imports System.Reflection
 
 ''' <summary>The program starts, and the Help tab opens the First Start Guide and About.</summary>
+<Collection("UI")>
 Public Class StartTests
     Private Class Starter
         Inherits Global.WebSave.My.MyApplication

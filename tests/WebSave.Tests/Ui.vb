@@ -5,10 +5,26 @@ Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+''' <summary>Every test class runs in this collection, which closes the program's windows and ends the
+''' UI thread after the last test.</summary>
+<CollectionDefinition("UI")>
+Public Class UiCollection
+    Implements ICollectionFixture(Of UiCollection.Session)
+
+    Public Class Session
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Ui.Finish()
+        End Sub
+    End Class
+End Class
+
 ''' <summary>Runs test code on one UI thread, where the program's default form instances live, and
 ''' works the program's windows as a user does.</summary>
 Friend Module Ui
     Private ReadOnly host As Control = StartHost()
+    Private uiThread As Thread
 
     Private Function StartHost() As Control
         Dim ready As New ManualResetEventSlim()
@@ -23,8 +39,20 @@ Friend Module Ui
         thread.IsBackground = True
         thread.Start()
         ready.Wait()
+        uiThread = thread
         Return made
     End Function
+
+    Public Sub Finish()
+        host.Invoke(Sub()
+                        For Each window In Application.OpenForms.Cast(Of Form)().ToList()
+                            window.Dispose()
+                        Next
+                        host.Dispose()
+                        Application.ExitThread()
+                    End Sub)
+        uiThread.Join()
+    End Sub
 
     Public Sub Run(action As Action)
         Dim failure As Exception = Nothing
