@@ -33,8 +33,8 @@ Public Class Form1
     End Sub
 
     Private Sub WebBrowser_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser.DocumentCompleted
-        ' Stops a rescan that Navigated, LocationChanged or GotFocus may still have pending.
-        GetElements.Stop()
+        ' Schedules a rescan of the loaded page; one that Navigated started is still pending and goes on.
+        GetElements.Start()
     End Sub
 
     Private Sub WebBrowser_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser.GotFocus
@@ -143,11 +143,11 @@ Public Class Form1
 
     Private Sub CopyImageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyImageToolStripMenuItem.Click
 
-        My.Computer.Clipboard.SetImage(PictureBox1.Image)
+        If PictureBox1.Image IsNot Nothing Then My.Computer.Clipboard.SetImage(PictureBox1.Image)
     End Sub
 
     Private Sub CopyImageLocationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyImageLocationToolStripMenuItem.Click
-        My.Computer.Clipboard.SetText(ListBox1.SelectedItem)
+        If ListBox1.SelectedItem IsNot Nothing Then My.Computer.Clipboard.SetText(ListBox1.SelectedItem)
     End Sub
 
     Private Sub SaveImagToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveImagToolStripMenuItem.Click

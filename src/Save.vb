@@ -10,6 +10,8 @@ Public Class Save
         ' Each tick re-reads the main window's image, so the preview and the details follow any
         ' change there. No Interval is set, so ticks come every 100 ms.
         PictureBox1.Image = Form1.PictureBox1.Image
+        ' With no preview there are no details to show.
+        If PictureBox1.Image Is Nothing Then Exit Sub
         IMAGE_HEIGHT.Text = PictureBox1.Image.Height
         IMG_WIdth.Text = PictureBox1.Image.Width
         IMGBounds.Text = PictureBox1.Image.PixelFormat
@@ -27,10 +29,9 @@ Public Class Save
     End Sub
 
     Private Sub SaveFileDialog1_FileOk(sender As Object, e As CancelEventArgs) Handles JPEG.FileOk
-        ' Save(String) picks the encoder from the image's own format, not from the name. The
-        ' appended extension only names the file. With DefaultExt "jpeg", a name typed as "pic"
-        ' arrives as "pic.jpeg" and is written as "pic.jpeg.jpg".
-        PictureBox1.Image.Save(JPEG.FileName & ".jpg")
+        ' The JPEG encoder writes the file; the appended extension only names it. With DefaultExt
+        ' "jpeg", a name typed as "pic" arrives as "pic.jpeg" and is written as "pic.jpeg.jpg".
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(JPEG.FileName & ".jpg", Imaging.ImageFormat.Jpeg)
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
@@ -72,43 +73,43 @@ Public Class Save
 
     ''' <summary>
     ''' Each FileOk runs only after the user confirms a name. Each one adds its own extension the
-    ''' same way.
+    ''' same way. GDI+ has no PCX, TGA or RAW encoder, so those three keep the image's own format.
     ''' </summary>
     Private Sub PNG_FileOk(sender As Object, e As CancelEventArgs) Handles PNG.FileOk
-        PictureBox1.Image.Save(PNG.FileName & ".png")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(PNG.FileName & ".png", Imaging.ImageFormat.Png)
     End Sub
 
     Private Sub GIF_FileOk(sender As Object, e As CancelEventArgs) Handles GIF.FileOk
-        PictureBox1.Image.Save(GIF.FileName & ".gif")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(GIF.FileName & ".gif", Imaging.ImageFormat.Gif)
     End Sub
 
     Private Sub TIFF_FileOk(sender As Object, e As CancelEventArgs) Handles TIFF.FileOk
-        PictureBox1.Image.Save(TIFF.FileName & ".tiff")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(TIFF.FileName & ".tiff", Imaging.ImageFormat.Tiff)
 
     End Sub
 
     Private Sub PCX_FileOk(sender As Object, e As CancelEventArgs) Handles PCX.FileOk
-        PictureBox1.Image.Save(PCX.FileName & ".pcx")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(PCX.FileName & ".pcx")
 
     End Sub
 
     Private Sub TGA_FileOk(sender As Object, e As CancelEventArgs) Handles TGA.FileOk
-        PictureBox1.Image.Save(TGA.FileName & ".tga")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(TGA.FileName & ".tga")
 
     End Sub
 
     Private Sub RAW_FileOk(sender As Object, e As CancelEventArgs) Handles RAW.FileOk
-        PictureBox1.Image.Save(RAW.FileName & ".raw")
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(RAW.FileName & ".raw")
 
     End Sub
 
     Private Sub VButton6_Click_1(sender As Object, e As EventArgs) Handles VButton6.Click
-        My.Computer.Clipboard.SetImage(PictureBox1.Image)
+        If PictureBox1.Image IsNot Nothing Then My.Computer.Clipboard.SetImage(PictureBox1.Image)
 
     End Sub
 
     Private Sub CopyImageToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyImageToolStripMenuItem.Click
-        My.Computer.Clipboard.SetImage(PictureBox1.Image)
+        If PictureBox1.Image IsNot Nothing Then My.Computer.Clipboard.SetImage(PictureBox1.Image)
 
     End Sub
 

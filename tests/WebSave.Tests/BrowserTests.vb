@@ -68,17 +68,20 @@ Public Class BrowserTests
     End Sub
 
     <Fact>
-    Public Sub BrowserMovingRescansTwoSecondsLaterButLoadingCancelsTheRescan()
+    Public Sub LoadingOrMovingTheBrowserRescansTwoSecondsLater()
         Ui.Run(Sub()
                    Dim window = Ui.MainWindow()
-                   Ui.Go(window, Path.Combine(Ui.NewSite(), "pictures.html"))
-                   Assert.False(window.GetElements.Enabled)
-                   window.ListBox1.Items.Clear()
-                   window.WebBrowser.Left += 1
-                   Assert.True(window.GetElements.Enabled)
-                   Assert.False(Ui.WaitFor(Function() window.ListBox1.Items.Count > 0, 1500))
-                   Assert.True(Ui.WaitFor(Function() window.ListBox1.Items.Count = 4, 3000))
-                   Assert.False(window.GetElements.Enabled)
+                   Dim page = Path.Combine(Ui.NewSite(), "pictures.html")
+                   For Each change As Action In {Sub() Ui.Go(window, page), Sub() window.WebBrowser.Left += 1}
+                       ' A rescan that an earlier load left pending runs first.
+                       Assert.True(Ui.WaitFor(Function() Not window.GetElements.Enabled))
+                       window.ListBox1.Items.Clear()
+                       change()
+                       Assert.True(window.GetElements.Enabled)
+                       Assert.False(Ui.WaitFor(Function() window.ListBox1.Items.Count > 0, 1500))
+                       Assert.True(Ui.WaitFor(Function() window.ListBox1.Items.Count = 4, 3000))
+                       Assert.False(window.GetElements.Enabled)
+                   Next
                End Sub)
     End Sub
 

@@ -1,14 +1,14 @@
 Imports System.Drawing.Imaging
 
 ''' <summary>The preview, the element list's tools and the Save window, on the images of a page
-''' listed by Get Elements: a.png, pics/b.gif and c.jpg.</summary>
+''' listed by the rescan after it loads: a.png, pics/b.gif and c.jpg.</summary>
 <Collection("UI")>
 Public Class ImageTests
     ''' <summary>The main window with the page's images listed and the first one previewed.</summary>
     Private Shared Function Listed() As Global.WebSave.Form1
         Dim window = Ui.MainWindow()
         Ui.Go(window, Path.Combine(Ui.NewSite(), "pictures.html"))
-        Ui.Click(window.VButton1)
+        Assert.True(Ui.WaitFor(Function() Not window.GetElements.Enabled AndAlso window.ListBox1.Items.Count = 4))
         window.ListBox1.SelectedIndex = 0
         Assert.True(Ui.WaitFor(Function() window.PictureBox1.Image IsNot Nothing AndAlso window.PictureBox1.Image.Size = New Size(30, 20)))
         Return window
@@ -64,11 +64,22 @@ Public Class ImageTests
                    window.CopyImageToolStripMenuItem.PerformClick()
                    Assert.True(Clipboard.ContainsImage())
                    window.CopyImageLocationToolStripMenuItem.PerformClick()
-                   Assert.Equal(window.ListBox1.Items(0), Clipboard.GetText())
+                   Dim address = window.ListBox1.Items(0)
+                   Assert.Equal(address, Clipboard.GetText())
+                   ' With nothing listed or previewed, the copies and the Save window leave the clipboard
+                   ' and the disk as they are.
+                   Ui.Click(window.VButton8)
+                   window.CopyImageToolStripMenuItem.PerformClick()
+                   window.CopyImageLocationToolStripMenuItem.PerformClick()
                    window.SaveImagToolStripMenuItem.PerformClick()
                    Dim save = Ui.Forms.Save
                    Try
                        Assert.True(save.Visible)
+                       Dim name = Path.Combine(Ui.NewSite(), "none")
+                       Ui.Answer(Sub() Ui.Click(save.VButton2), Sub(shown) Ui.ChooseFile(shown, name))
+                       Assert.False(File.Exists(name & ".png"))
+                       Ui.Click(save.VButton6)
+                       Assert.Equal(address, Clipboard.GetText())
                    Finally
                        save.Close()
                    End Try
@@ -94,24 +105,24 @@ Public Class ImageTests
     End Sub
 
     <Fact>
-    Public Sub EachSaveButtonWritesTheImageInItsOwnFormatUnderItsExtension()
+    Public Sub EachSaveButtonWritesTheImageInItsFormatUnderItsExtension()
         Ui.Run(Sub()
                    Dim window = Listed()
-                   window.ListBox1.SelectedIndex = 1
-                   Assert.True(Ui.WaitFor(Function() window.PictureBox1.Image IsNot Nothing AndAlso window.PictureBox1.Image.Size = New Size(40, 25)))
                    Dim folder = Ui.NewSite()
                    InSaveWindow(window, Sub(save)
                        Dim buttons = {save.VButton1, save.VButton2, save.VButton4, save.VButton3, save.PCXBTN, save.VButton5, save.VButton8}
                        Dim dialogs = {save.JPEG, save.PNG, save.GIF, save.TIFF, save.PCX, save.TGA, save.RAW}
                        Dim extensions = {".jpg", ".png", ".gif", ".tiff", ".pcx", ".tga", ".raw"}
+                       ' GDI+ has no PCX, TGA or RAW encoder: those keep the PNG's own format.
+                       Dim formats = {ImageFormat.Jpeg, ImageFormat.Png, ImageFormat.Gif, ImageFormat.Tiff, ImageFormat.Png, ImageFormat.Png, ImageFormat.Png}
                        For i = 0 To buttons.Length - 1
                            Dim name = Path.Combine(folder, "saved" & i), button = buttons(i)
                            Ui.Answer(Sub() Ui.Click(button), Sub(shown) Ui.ChooseFile(shown, name))
                            Dim written = dialogs(i).FileName & extensions(i)
                            Assert.StartsWith(name, written)
                            Using copy = Image.FromFile(written)
-                               Assert.Equal(ImageFormat.Gif, copy.RawFormat)
-                               Assert.Equal(New Size(40, 25), copy.Size)
+                               Assert.Equal(formats(i), copy.RawFormat)
+                               Assert.Equal(New Size(30, 20), copy.Size)
                            End Using
                        Next
                    End Sub)
