@@ -28,7 +28,7 @@ Public Class Save
 
     End Sub
 
-    Private Sub SaveFileDialog1_FileOk(sender As Object, e As CancelEventArgs) Handles JPEG.FileOk
+    Private Sub JPEG_FileOk(sender As Object, e As CancelEventArgs) Handles JPEG.FileOk
         ' The JPEG encoder writes the file; the appended extension only names it. With DefaultExt
         ' "jpeg", a name typed as "pic" arrives as "pic.jpeg" and is written as "pic.jpeg.jpg".
         If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(JPEG.FileName & ".jpg", Imaging.ImageFormat.Jpeg)
@@ -52,10 +52,7 @@ Public Class Save
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handles PCXBTN, not VButton6.
-    ''' </summary>
-    Private Sub VButton6_Click(sender As Object, e As EventArgs) Handles PCXBTN.click
+    Private Sub PCXBTN_Click(sender As Object, e As EventArgs) Handles PCXBTN.Click
         PCX.ShowDialog()
     End Sub
 
@@ -103,7 +100,7 @@ Public Class Save
 
     End Sub
 
-    Private Sub VButton6_Click_1(sender As Object, e As EventArgs) Handles VButton6.Click
+    Private Sub VButton6_Click(sender As Object, e As EventArgs) Handles VButton6.Click
         If PictureBox1.Image IsNot Nothing Then My.Computer.Clipboard.SetImage(PictureBox1.Image)
 
     End Sub
