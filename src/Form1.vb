@@ -208,7 +208,6 @@ Public Class Form1
     End Sub
 
     Private Sub VButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VButton11.Click
-        Dim Wps As New WebPage_Source
         ' Only the body's markup is shown; the head is not included.
         WebPage_Source.RichTextBox1.Text = WebBrowser.Document.Body.InnerHtml
         WebPage_Source.Show()

@@ -22,7 +22,6 @@ Public Class Save
     End Sub
 
     Private Sub VButton1_Click(sender As Object, e As EventArgs) Handles VButton1.Click
-        Dim savefile As Image = PictureBox1.Image
         JPEG.ShowDialog()
 
 
