@@ -80,7 +80,11 @@ Public Class Save
     End Sub
 
     Private Sub TIFF_FileOk(sender As Object, e As CancelEventArgs) Handles TIFF.FileOk
-        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(TIFF.FileName & ".tiff", Imaging.ImageFormat.Tiff)
+        ' Mono's TIFF encoder takes no indexed pixel format (a GIF's, say), so a full-colour copy is written.
+        If PictureBox1.Image Is Nothing Then Exit Sub
+        Using copy As New Bitmap(PictureBox1.Image)
+            copy.Save(TIFF.FileName & ".tiff", Imaging.ImageFormat.Tiff)
+        End Using
 
     End Sub
 

@@ -125,6 +125,15 @@ Public Class ImageTests
                                Assert.Equal(New Size(30, 20), copy.Size)
                            End Using
                        Next
+                       ' A GIF loads with an indexed pixel format, which Mono's TIFF encoder doesn't take.
+                       window.ListBox1.SelectedIndex = 1
+                       Assert.True(Ui.WaitFor(Function() save.IMG_WIdth.Text = "40"))
+                       Dim gifName = Path.Combine(folder, "gif")
+                       Ui.Answer(Sub() Ui.Click(save.VButton3), Sub(shown) Ui.ChooseFile(shown, gifName))
+                       Using copy = Image.FromFile(save.TIFF.FileName & ".tiff")
+                           Assert.Equal(ImageFormat.Tiff, copy.RawFormat)
+                           Assert.Equal(New Size(40, 25), copy.Size)
+                       End Using
                    End Sub)
                End Sub)
     End Sub
